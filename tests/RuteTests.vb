@@ -16,7 +16,8 @@ Public Class RuteTests
         GetType(Control).GetMethod("OnClick", Tersembunyi).Invoke(c, {EventArgs.Empty})
     End Sub
 
-    ' Runs aksi, closes the MessageBox that it shows and returns the box's text.
+    ' Runs aksi, closes the MessageBox that it shows and returns the box's text
+    ' (under Mono a MessageBox is a form of its own, holding its text in msgbox_text).
     Private Shared Function Pesan(aksi As Action) As String
         Dim teks As String = Nothing
         Dim timer As New Timer With {.Interval = 100}
