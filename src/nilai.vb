@@ -3,18 +3,18 @@ Public Class nilai
     Public scor As Integer = 3
     Public benar As Integer = 0
 
-    Public Sub nila(a As Integer)
-        nil += a
+    Public Sub nila(poin As Integer)
+        nil += poin
     End Sub
-    Public Sub score(b As Integer)
-        scor -= b
+    Public Sub score(nyawa As Integer)
+        scor -= nyawa
         ' Lives start at three; reaching exactly zero shows the loss and closes utama.
         If scor = 0 Then
             MessageBox.Show("Anda Kalah")
             utama.Close()
         End If
     End Sub
-    Public Sub ben(c As Integer)
-        benar += c
+    Public Sub ben(jumlah As Integer)
+        benar += jumlah
     End Sub
 End Class
